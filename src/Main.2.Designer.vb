@@ -1,0 +1,60 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rb1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb5 As System.Windows.Forms.RadioButton
+    Friend WithEvents pModules As System.Windows.Forms.Panel
+    Friend WithEvents p1 As System.Windows.Forms.Panel
+    Friend WithEvents b1S As System.Windows.Forms.Button
+    Friend WithEvents b1Mi As System.Windows.Forms.Button
+    Friend WithEvents b1W As System.Windows.Forms.Button
+    Friend WithEvents b1H As System.Windows.Forms.Button
+    Friend WithEvents b1D As System.Windows.Forms.Button
+    Friend WithEvents b1Mo As System.Windows.Forms.Button
+    Friend WithEvents b1Y As System.Windows.Forms.Button
+    Friend WithEvents tb1Result As System.Windows.Forms.TextBox
+    Friend WithEvents lR1 As System.Windows.Forms.Label
+    Friend WithEvents lS1 As System.Windows.Forms.Label
+    Friend WithEvents nud1S As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lMi1 As System.Windows.Forms.Label
+    Friend WithEvents nud1Mi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lH1 As System.Windows.Forms.Label
+    Friend WithEvents nud1H As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lD1 As System.Windows.Forms.Label
+    Friend WithEvents nud1D As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lW1 As System.Windows.Forms.Label
+    Friend WithEvents nud1W As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lM1 As System.Windows.Forms.Label
+    Friend WithEvents nud1Mo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lY1 As System.Windows.Forms.Label
+    Friend WithEvents nud1Y As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rb1Sub As System.Windows.Forms.RadioButton
+    Friend WithEvents rb1Add As System.Windows.Forms.RadioButton
+    Friend WithEvents lFrom1 As System.Windows.Forms.Label
+    Friend WithEvents dtp1Time As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp1Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents p2 As System.Windows.Forms.Panel
+    Friend WithEvents dtp2TimeFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp2DateFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp2TimeTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp2DateTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lTo2 As System.Windows.Forms.Label
+    Friend WithEvents lFrom2 As System.Windows.Forms.Label
+    Friend WithEvents gb2 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb2Integ As System.Windows.Forms.TextBox
+    Friend WithEvents lDiffI2 As System.Windows.Forms.Label
+    Friend WithEvents tb2S As System.Windows.Forms.TextBox
+    Friend WithEvents tb2Mi As System.Windows.Forms.TextBox
+    Friend WithEvents tb2H As System.Windows.Forms.TextBox
+    Friend WithEvents tb2D As System.Windows.Forms.TextBox
+    Friend WithEvents tb2W As System.Windows.Forms.TextBox
+    Friend WithEvents tb2Mo As System.Windows.Forms.TextBox
+    Friend WithEvents tb2Y As System.Windows.Forms.TextBox
+    Friend WithEvents lS2 As System.Windows.Forms.Label
+    Friend WithEvents lMi2 As System.Windows.Forms.Label
+    Friend WithEvents lH2 As System.Windows.Forms.Label
+    Friend WithEvents lD2 As System.Windows.Forms.Label
+    Friend WithEvents lW2 As System.Windows.Forms.Label
+
+End Class
