@@ -1,0 +1,60 @@
+' Test harness: starts the program as its user does (the application framework's Run, on an STA
+' thread), runs every Public Sub of the *Tests modules, each on the program's UI thread when it
+' touches the forms, and prints "N passed, N failed".
+Module Runner
+
+    Public MainForm As Main
+
+    Function Main() As Integer
+        Dim ui As New Threading.Thread(Sub() My.MyProject.Application.Run(New String() {}))
+        ui.SetApartmentState(Threading.ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Dim waited As Integer = 0
+        Do While MainForm Is Nothing AndAlso waited < 60000
+            Threading.Thread.Sleep(200) : waited += 200
+            Dim f As Main = TryCast(Application.OpenForms("Main"), Main)
+            If f IsNot Nothing AndAlso f.IsHandleCreated Then MainForm = f
+        Loop
+
+        Dim passed, failed As Integer
+        For Each t As Type In GetType(Runner).Assembly.GetTypes()
+            If Not t.Name.EndsWith("Tests") Then Continue For
+            For Each m As Reflection.MethodInfo In t.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly)
+                Try
+                    m.Invoke(Nothing, Nothing)
+                    passed += 1
+                    Console.WriteLine("PASS " & m.Name)
+                Catch ex As Reflection.TargetInvocationException
+                    failed += 1
+                    Console.WriteLine("FAIL " & m.Name & ": " & ex.InnerException.ToString)
+                End Try
+            Next
+        Next
+        Console.WriteLine(passed & " passed, " & failed & " failed")
+        Return IIf(failed = 0, 0, 1)
+    End Function
+
+    ' Runs code on the program's UI thread, where My.Forms.Main is the running main form.
+    Sub Ui(ByVal action As Action)
+        MainForm.Invoke(action)
+    End Sub
+
+    Sub Check(ByVal condition As Boolean, ByVal what As String)
+        If Not condition Then Throw New Exception(what)
+    End Sub
+
+    Sub Equal(ByVal expected As Object, ByVal actual As Object, ByVal what As String)
+        If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected [" & CStr(expected) & "], got [" & CStr(actual) & "]")
+    End Sub
+
+    ' Polls until the condition holds or the time runs out.
+    Function WaitFor(ByVal condition As Func(Of Boolean), ByVal seconds As Integer) As Boolean
+        For i As Integer = 1 To seconds * 5
+            If condition() Then Return True
+            Threading.Thread.Sleep(200)
+        Next
+        Return condition()
+    End Function
+
+End Module
