@@ -242,7 +242,7 @@ Module SelfService
                                     If My.Settings.weekends.Contains("6") = True Then weekends += 1
                             End Select
                             DTStart = DTStart.AddDays(1)
-                        Loop While DTStart <= DTEnd ' end loop
+                        Loop While DTStart.Date <= DTEnd.Date ' end loop (dates only: the pickers carry a time of day)
                         .tb3Sun.Text = Format(sun, "#,0").ToString() ' display the result in UI
                         .tb3Mon.Text = Format(mon, "#,0").ToString()
                         .tb3Tues.Text = Format(tues, "#,0").ToString()

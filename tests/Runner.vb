@@ -16,6 +16,7 @@ Module Runner
             Dim f As Main = TryCast(Application.OpenForms("Main"), Main)
             If f IsNot Nothing AndAlso f.IsHandleCreated Then MainForm = f
         Loop
+        WaitFor(Function() Not loading, 30)
 
         Dim passed, failed As Integer
         For Each t As Type In GetType(Runner).Assembly.GetTypes()
@@ -55,6 +56,29 @@ Module Runner
             Threading.Thread.Sleep(200)
         Next
         Return condition()
+    End Function
+
+End Module
+
+Module Quiet
+
+    ' Sets a number field with its ValueChanged handlers unhooked (the WithEvents field is set to
+    ' Nothing and back), so the integrity check that those handlers run first is never reached.
+    Sub SetQuiet(ByVal name As String, ByVal value As Decimal)
+        Dim field As Reflection.PropertyInfo = GetType(Main).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim box As NumericUpDown = field.GetValue(MainForm)
+        field.SetValue(MainForm, Nothing)
+        box.Value = value
+        field.SetValue(MainForm, box)
+    End Sub
+
+    ' Calls one of the form's private handlers, as its control's event would.
+    Sub Raise(ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
+        GetType(Main).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MainForm, New Object() {sender, e})
+    End Sub
+
+    Function LongDateTime(ByVal value As DateTime) As String
+        Return Format(value, "Long Date") & " " & Format(value, "Long Time")
     End Function
 
 End Module
