@@ -19,7 +19,7 @@ Module Runner
         WaitFor(Function() Not loading, 30)
 
         Dim passed, failed As Integer
-        For Each t As Type In GetType(Runner).Assembly.GetTypes()
+        For Each t As Type In GetType(Runner).Assembly.GetTypes().OrderBy(Function(type) type.Name <> "StartTests")
             If Not t.Name.EndsWith("Tests") Then Continue For
             For Each m As Reflection.MethodInfo In t.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly)
                 Try
