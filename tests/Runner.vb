@@ -5,7 +5,9 @@ Module Runner
 
     Public MainForm As Main
 
-    Function Main() As Integer
+    Sub Main()
+        ' The update server of this run (tests/run), as the user's own setting.
+        My.Settings.u_ver = "http://127.0.0.1:8765/latestver.txt"
         Dim ui As New Threading.Thread(Sub() My.MyProject.Application.Run(New String() {}))
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.IsBackground = True
@@ -33,8 +35,9 @@ Module Runner
             Next
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
-        Return IIf(failed = 0, 0, 1)
-    End Function
+        Console.Out.Flush()
+        Environment.Exit(IIf(failed = 0, 0, 1))
+    End Sub
 
     ' Runs code on the program's UI thread, where My.Forms.Main is the running main form.
     Sub Ui(ByVal action As Action)
@@ -80,5 +83,58 @@ Module Quiet
     Function LongDateTime(ByVal value As DateTime) As String
         Return Format(value, "Long Date") & " " & Format(value, "Long Time")
     End Function
+
+End Module
+
+Module Dialogs
+
+    ' Starts an action on the UI thread without waiting, for actions that open a modal dialog.
+    Function Later(ByVal action As Action) As IAsyncResult
+        Return MainForm.BeginInvoke(action)
+    End Function
+
+    ' The newest open form other than the main form (and other than the one given), once one is up.
+    Function WaitDialog(Optional ByVal besides As Form = Nothing) As Form
+        Dim found As Form = Nothing
+        WaitFor(Function()
+                    Ui(Sub() found = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f IsNot MainForm AndAlso f IsNot besides AndAlso f.Visible))
+                    Return found IsNot Nothing
+                End Function, 20)
+        Check(found IsNot Nothing, "a dialog opens")
+        Return found
+    End Function
+
+    ' What a message box says (its text), or the title of any other dialog.
+    Function Said(ByVal dialog As Form) As String
+        Dim text As Reflection.FieldInfo = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(text Is Nothing, dialog.Text, CStr(text.GetValue(dialog)))
+    End Function
+
+    Sub Reply(ByVal dialog As Form, ByVal result As DialogResult)
+        Ui(Sub() dialog.DialogResult = result)
+    End Sub
+
+    ' Types into an input box and accepts it.
+    Sub Type(ByVal dialog As Form, ByVal typed As String)
+        Ui(Sub()
+               dialog.Controls.OfType(Of TextBox).First().Text = typed
+               CType(dialog.AcceptButton, Button).PerformClick()
+           End Sub)
+    End Sub
+
+    ' The address the explorer stand-in printed (into this run's log) while the action ran.
+    Function OpenedBy(ByVal action As Action) As String
+        Dim addresses As Func(Of String()) = Function() IO.File.ReadAllLines(Environment.GetEnvironmentVariable("TESTS_LOG")).Where(Function(line) line.StartsWith("http")).ToArray()
+        Dim before As Integer = addresses().Length
+        Ui(action)
+        Check(WaitFor(Function() addresses().Length > before, 10), "an address is opened")
+        Return addresses().Last()
+    End Function
+
+    ' Clicks a menu item as the mouse does: its menu raises ItemClicked (Mono's PerformClick raises
+    ' only the item's own Click).
+    Sub ClickMenu(ByVal item As ToolStripItem)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, New Object() {New ToolStripItemClickedEventArgs(item)})
+    End Sub
 
 End Module
