@@ -21,6 +21,25 @@ Module ModuleTests
            End Sub)
     End Sub
 
+    Public Sub J2_ResultPastTheCalendarSaysOutOfRange()
+        Ui(Sub()
+               MainForm.dtp1Date.Value = New Date(9998, 12, 1)
+               SetQuiet("nud1Y", 5)
+           End Sub)
+        Try
+            Dim calculating As IAsyncResult = Later(Sub() DTCalculate("DT", False))
+            Dim box As Form = WaitDialog()
+            Equal("The result is out of the supported date range.", Said(box), "out of range")
+            Reply(box, DialogResult.OK)
+            MainForm.EndInvoke(calculating)
+        Finally
+            Ui(Sub()
+                   SetQuiet("nud1Y", 0)
+                   MainForm.b1T.PerformClick()
+               End Sub)
+        End Try
+    End Sub
+
     Public Sub J3_WorkingAndWeekendDaysStepOverTheWeekendSetting()
         Ui(Sub()
                MainForm.rb1Weekdays.Checked = True

@@ -14,7 +14,6 @@ Module OptionTests
                Equal(TimeZoneInfo.GetSystemTimeZones.Count, MainForm.tlv6All.Items.Count, "every zone listed")
                Equal(tokyo, My.Settings.compareTZA, "zone choice saved")
                Equal(utc, My.Settings.baseTZ, "base zone saved")
-               Console.WriteLine("J8: base " & utc & ", zone A " & tokyo & " -> " & MainForm.tb6ResultA.Text)
            End Sub)
     End Sub
 
