@@ -3,7 +3,7 @@
 Namespace TSSFL.Utility
 
     Public Class TFile
-        ' Value of key in [section] of an INI file; empty when the file, section or key is missing.
+        ' Value of key in [section] of an INI file; empty when the section or key is missing.
         Public Shared Function ReadIni(ByVal path As String, ByVal section As String, ByVal key As String) As String
             Dim current As String = String.Empty
             For Each line As String In IO.File.ReadAllLines(path)
