@@ -40,6 +40,8 @@ Module SelfService
             End If
         Catch ex As Exception
             If silent = False Then MsgBox(promptText, MsgBoxStyle.Exclamation) ' say can not check for new version
+        Finally
+            WC.Dispose() ' release the WebClient, whether the check worked or not
         End Try
     End Sub
 
