@@ -1,12 +1,3 @@
-Imports ADTC.DT
-Imports ADTC.IO
-Imports ADTC.Lang
-Imports ADTC.Office
-Imports ADTC.Screen
-Imports ADTC.Net
-Imports ADTC.WinDef
-Imports ADTC.Xml
-
 Partial Public Class Main
 	Inherits System.Windows.Forms.Form
 

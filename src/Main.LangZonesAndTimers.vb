@@ -3,15 +3,10 @@ Imports System.Threading
 Imports System.Web
 Imports System.Windows.Forms.Form
 Imports System.Xml
-Imports TSSFL.NumberFormat
-Imports TSSFL.Registry
-Imports TSSFL.Web
-Imports LicEncDec
 Imports System.Linq
 Imports System.Drawing.Drawing2D
 Imports TSSFL
 Imports TSSFL.UIControl
-Imports TSSFL.Crypt
 
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
