@@ -30,8 +30,7 @@ Partial Public Class Main
         ' Last-entered values are kept only in calendar mode. Days has no case, so day changes are
         ' not remembered.
         If rb1Calendar.Checked Then
-            Dim p = DirectCast(sender, Control)
-            Select Case p.Name
+            Select Case DirectCast(sender, Control).Name
                 Case "nud1Y" : _lastYears = nud1Y.Value
                 Case "nud1Mo" : _lastMonths = nud1Mo.Value
                 Case "nud1W" : _lastWeeks = nud1W.Value
@@ -138,9 +137,9 @@ Partial Public Class Main
         p7.Visible = False
         p1.Visible = True
         Me.ClientSize = New Size(p1.Width + 18, p1.Top + p1.Height + 9)
-        DirectCast(tlv6All, ListView).Columns(0).Text &= " ▲"
-        DirectCast(tlv6All, ListView).ListViewItemSorter = New UIControl.ListViewItemComparer(0, SortOrder.Ascending)
-        DirectCast(tlv6All, ListView).Sorting = SortOrder.Ascending
+        tlv6All.Columns(0).Text &= " ▲"
+        tlv6All.ListViewItemSorter = New UIControl.ListViewItemComparer(0, SortOrder.Ascending)
+        tlv6All.Sorting = SortOrder.Ascending
         LoadLangText()
         For Each st In TimeZoneInfo.GetSystemTimeZones
             cb6BaseTZ.Items.Add(st.DisplayName)

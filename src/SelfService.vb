@@ -122,13 +122,13 @@ Module SelfService
                 Case "CONV" ' Conversion
                     Try
                         Dim Result As Double = CDbl(.nud4Y.Value) * 365.25 * 24 * 3600 + CDbl(.nud4Mo.Value) * 30.4375 * 24 * 3600 + CDbl(.nud4W.Value * 3600 * 24 * 7) + CDbl(.nud4D.Value * 3600 * 24) + CDbl(.nud4H.Value * 3600) + CDbl(.nud4Mi.Value * 60) + CDbl(.nud4S.Value) ' convert from different units to seconds
-                        .tb4Y.Text = Format(Result / 3600 / 24 / 365.25, "#,0.###").ToString()
-                        .tb4Mo.Text = Format(Result / 3600 / 24 / 30.4375, "#,0.##").ToString()
-                        .tb4W.Text = Format(Result / 3600 / 24 / 7, "#,0.#").ToString()
-                        .tb4D.Text = Format(Result / 3600 / 24, "#,0.#").ToString()
-                        .tb4H.Text = Format(Result / 3600, "#,0.#").ToString()
-                        .tb4Mi.Text = Format(Result / 60, "#,0.#").ToString()
-                        .tb4S.Text = Format(Result, "#,0").ToString() ' display the result in UI
+                        .tb4Y.Text = Format(Result / 3600 / 24 / 365.25, "#,0.###")
+                        .tb4Mo.Text = Format(Result / 3600 / 24 / 30.4375, "#,0.##")
+                        .tb4W.Text = Format(Result / 3600 / 24 / 7, "#,0.#")
+                        .tb4D.Text = Format(Result / 3600 / 24, "#,0.#")
+                        .tb4H.Text = Format(Result / 3600, "#,0.#")
+                        .tb4Mi.Text = Format(Result / 60, "#,0.#")
+                        .tb4S.Text = Format(Result, "#,0") ' display the result in UI
                     Catch ex As Exception ' if we encounter an out of range error
                         MsgBox(GetWord("out_range_sou"), MsgBoxStyle.Exclamation)
                     End Try
@@ -138,13 +138,13 @@ Module SelfService
                         Dim DTFrom As DateTime = New DateTime(.dtp2DateFrom.Value.Year, .dtp2DateFrom.Value.Month, .dtp2DateFrom.Value.Day, .dtp2TimeFrom.Value.Hour, .dtp2TimeFrom.Value.Minute, .dtp2TimeFrom.Value.Second) ' starting date/time
                         Dim DTTo As DateTime = New DateTime(.dtp2DateTo.Value.Year, .dtp2DateTo.Value.Month, .dtp2DateTo.Value.Day, .dtp2TimeTo.Value.Hour, .dtp2TimeTo.Value.Minute, .dtp2TimeTo.Value.Second) ' ending date time
                         Dim r1 As Long = DateDiff(DateInterval.Second, DTFrom, DTTo) ' get the time difference in seconds
-                        .tb2Y.Text = Format(r1 / 3600 / 24 / 365.25, "#,0.###").ToString()
-                        .tb2Mo.Text = Format(r1 / 3600 / 24 / 30.4375, "#,0.##").ToString()
-                        .tb2W.Text = Format(r1 / 3600 / 24 / 7, "#,0.#").ToString()
-                        .tb2D.Text = Format(r1 / 3600 / 24, "#,0.#").ToString()
-                        .tb2H.Text = Format(r1 / 3600, "#,0.#").ToString()
-                        .tb2Mi.Text = Format(r1 / 60, "#,0.#").ToString()
-                        .tb2S.Text = Format(r1, "#,0").ToString() ' display the result in UI
+                        .tb2Y.Text = Format(r1 / 3600 / 24 / 365.25, "#,0.###")
+                        .tb2Mo.Text = Format(r1 / 3600 / 24 / 30.4375, "#,0.##")
+                        .tb2W.Text = Format(r1 / 3600 / 24 / 7, "#,0.#")
+                        .tb2D.Text = Format(r1 / 3600 / 24, "#,0.#")
+                        .tb2H.Text = Format(r1 / 3600, "#,0.#")
+                        .tb2Mi.Text = Format(r1 / 60, "#,0.#")
+                        .tb2S.Text = Format(r1, "#,0") ' display the result in UI
                         ' The absolute seconds are split into years, months, weeks, days, hours,
                         ' minutes and seconds, largest unit first. Each step keeps the remainder
                         ' of the one before. The moduli are the same fixed units: 31,557,600
@@ -245,18 +245,18 @@ Module SelfService
                             End Select
                             DTStart = DTStart.AddDays(1)
                         Loop While DTStart.Date <= DTEnd.Date ' end loop (dates only: the pickers carry a time of day)
-                        .tb3Sun.Text = Format(sun, "#,0").ToString() ' display the result in UI
-                        .tb3Mon.Text = Format(mon, "#,0").ToString()
-                        .tb3Tues.Text = Format(tues, "#,0").ToString()
-                        .tb3Wed.Text = Format(wed, "#,0").ToString()
-                        .tb3Thur.Text = Format(thur, "#,0").ToString()
-                        .tb3Fri.Text = Format(fri, "#,0").ToString()
-                        .tb3Sat.Text = Format(sat, "#,0").ToString()
-                        .tb3Weekends.Text = Format(weekends, "#,0").ToString()
+                        .tb3Sun.Text = Format(sun, "#,0") ' display the result in UI
+                        .tb3Mon.Text = Format(mon, "#,0")
+                        .tb3Tues.Text = Format(tues, "#,0")
+                        .tb3Wed.Text = Format(wed, "#,0")
+                        .tb3Thur.Text = Format(thur, "#,0")
+                        .tb3Fri.Text = Format(fri, "#,0")
+                        .tb3Sat.Text = Format(sat, "#,0")
+                        .tb3Weekends.Text = Format(weekends, "#,0")
                         ' Weekdays are every counted day minus those whose digit is in the
                         ' weekends setting.
-                        .tb3Weekdays.Text = Format(sun + mon + tues + wed + thur + fri + sat - weekends, "#,0").ToString()
-                        .tb3Calendar.Text = Format(sun + mon + tues + wed + thur + fri + sat, "#,0").ToString()
+                        .tb3Weekdays.Text = Format(sun + mon + tues + wed + thur + fri + sat - weekends, "#,0")
+                        .tb3Calendar.Text = Format(sun + mon + tues + wed + thur + fri + sat, "#,0")
                     Catch ex As Exception ' if we encounter an out of range error
                         MsgBox(GetWord("from_to_date"), MsgBoxStyle.Exclamation)
                     End Try
