@@ -95,14 +95,14 @@ Partial Public Class Main
 			Case "b6Copy4"
 				Clipboard.SetText(cb6TZD.Text & " " & tb6ResultD.Text)
 			Case "b6Copy5"     'All tab6
-				Dim salinan = String.Empty
+				Dim allRows = String.Empty
 				For Each itm As ListViewItem In tlv6All.Items
 					' SubItems(1) requires each row to have a second column. Every line, including
 					' the last, ends with vbNewLine. An empty list yields an empty string, which
 					' SetText rejects.
-					salinan &= itm.Text & " " & itm.SubItems(1).Text & vbNewLine
+					allRows &= itm.Text & " " & itm.SubItems(1).Text & vbNewLine
 				Next
-				Clipboard.SetText(salinan)
+				Clipboard.SetText(allRows)
         End Select
 	End Sub
 	Private Sub bLicense_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bLicense.Click

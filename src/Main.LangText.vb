@@ -8,8 +8,8 @@ Partial Public Class Main
 
 		Dim tsmi As ToolStripMenuItem
 
-		Dim intReplace As Integer
-		Dim boolReplace As Boolean
+		Dim arrowColumn As Integer
+		Dim langChecked As Boolean
 		Dim iMaxWidth, i As Integer
 
 #Region "Controls"
@@ -57,9 +57,9 @@ Partial Public Class Main
 #Region "tlv6All.Columns"
 		For Each ch As ColumnHeader In tlv6All.Columns
 			' Record the column with the sort arrow before its text is replaced, because
-			' translating drops the arrow. If no header has an arrow, intReplace stays 0 and the
+			' translating drops the arrow. If no header has an arrow, arrowColumn stays 0 and the
 			' arrow goes on the first column.
-			If ch.Text.Contains("▲") OrElse ch.Text.Contains("▼") Then intReplace = ch.Index
+			If ch.Text.Contains("▲") OrElse ch.Text.Contains("▼") Then arrowColumn = ch.Index
 
 			If ch.Tag IsNot Nothing Then If ch.Tag.ToString.Length > 0 Then ch.Text = SelfService.GetWord(ch.Tag.ToString)
 		Next ch
@@ -69,9 +69,9 @@ Partial Public Class Main
 
 		' Both Descending and None get the down arrow.
 		If tlv6All.Sorting = SortOrder.Ascending Then
-			tlv6All.Columns(intReplace).Text &= " ▲"
+			tlv6All.Columns(arrowColumn).Text &= " ▲"
 		Else
-			tlv6All.Columns(intReplace).Text &= " ▼"
+			tlv6All.Columns(arrowColumn).Text &= " ▼"
 		End If
 #End Region
 
@@ -135,13 +135,13 @@ Partial Public Class Main
 				   (My.Settings.lang = "tr" AndAlso tsmi.Text = "Türkçe") OrElse
 				   (My.Settings.lang = "sc" AndAlso tsmi.Text = "简体中文") OrElse
 				   (My.Settings.lang = "tc" AndAlso tsmi.Text = "繁體中文") Then
-					tsmi.Checked = True : boolReplace = True
+					tsmi.Checked = True : langChecked = True
 					Exit For
 				End If
 			End If
 		Next o
 		' If the saved code matches no entry, English is ticked instead.
-		If Not boolReplace Then
+		If Not langChecked Then
 			For Each o As Object In cmsLangs.Items
 				If TypeOf o Is ToolStripMenuItem Then
 					tsmi = CType(o, ToolStripMenuItem)

@@ -137,48 +137,47 @@ Module SelfService
                     Try
                         Dim DTFrom As DateTime = New DateTime(.dtp2DateFrom.Value.Year, .dtp2DateFrom.Value.Month, .dtp2DateFrom.Value.Day, .dtp2TimeFrom.Value.Hour, .dtp2TimeFrom.Value.Minute, .dtp2TimeFrom.Value.Second) ' starting date/time
                         Dim DTTo As DateTime = New DateTime(.dtp2DateTo.Value.Year, .dtp2DateTo.Value.Month, .dtp2DateTo.Value.Day, .dtp2TimeTo.Value.Hour, .dtp2TimeTo.Value.Minute, .dtp2TimeTo.Value.Second) ' ending date time
-                        Dim r1 As Long = DateDiff(DateInterval.Second, DTFrom, DTTo) ' get the time difference in seconds
-                        .tb2Y.Text = Format(r1 / 3600 / 24 / 365.25, "#,0.###")
-                        .tb2Mo.Text = Format(r1 / 3600 / 24 / 30.4375, "#,0.##")
-                        .tb2W.Text = Format(r1 / 3600 / 24 / 7, "#,0.#")
-                        .tb2D.Text = Format(r1 / 3600 / 24, "#,0.#")
-                        .tb2H.Text = Format(r1 / 3600, "#,0.#")
-                        .tb2Mi.Text = Format(r1 / 60, "#,0.#")
-                        .tb2S.Text = Format(r1, "#,0") ' display the result in UI
+                        Dim diffSeconds As Long = DateDiff(DateInterval.Second, DTFrom, DTTo) ' get the time difference in seconds
+                        .tb2Y.Text = Format(diffSeconds / 3600 / 24 / 365.25, "#,0.###")
+                        .tb2Mo.Text = Format(diffSeconds / 3600 / 24 / 30.4375, "#,0.##")
+                        .tb2W.Text = Format(diffSeconds / 3600 / 24 / 7, "#,0.#")
+                        .tb2D.Text = Format(diffSeconds / 3600 / 24, "#,0.#")
+                        .tb2H.Text = Format(diffSeconds / 3600, "#,0.#")
+                        .tb2Mi.Text = Format(diffSeconds / 60, "#,0.#")
+                        .tb2S.Text = Format(diffSeconds, "#,0") ' display the result in UI
                         ' The absolute seconds are split into years, months, weeks, days, hours,
                         ' minutes and seconds, largest unit first. Each step keeps the remainder
                         ' of the one before. The moduli are the same fixed units: 31,557,600
                         ' (365.25 d), 2,629,800 (30.4375 d), 604,800 (7 d), 86,400, 3,600 and 60.
                         ' Example: 90,061 s gives 1 day 1 hour 1 min 1 sec.
-                        Dim n As Long = Int(Math.Abs(r1) / 3600 / 24 / 365.25)
-                        Dim r2 As Double = Math.Abs(r1) Mod 31557600
-                        Dim o As Long = Int(Math.Abs(r2) / 3600 / 24 / 30.4375)
-                        r2 = Math.Abs(r2) Mod 2629800
-                        Dim p As Long = Int(Math.Abs(r2) / 3600 / 24 / 7)
-                        r2 = Math.Abs(r2) Mod 604800
-                        Dim q As Long = Int(Math.Abs(r2) / 3600 / 24)
-                        r2 = Math.Abs(r2) Mod 86400
-                        Dim h As Long = Int(Math.Abs(r2) / 3600)
-                        r2 = Math.Abs(r2) Mod 3600
-                        Dim m As Long = Int(Math.Abs(r2) / 60)
-                        r2 = Math.Abs(r2) Mod 60
-                        r2 = CInt(r2)
+                        Dim years As Long = Int(Math.Abs(diffSeconds) / 3600 / 24 / 365.25)
+                        Dim rest As Double = Math.Abs(diffSeconds) Mod 31557600
+                        Dim months As Long = Int(Math.Abs(rest) / 3600 / 24 / 30.4375)
+                        rest = Math.Abs(rest) Mod 2629800
+                        Dim weeks As Long = Int(Math.Abs(rest) / 3600 / 24 / 7)
+                        rest = Math.Abs(rest) Mod 604800
+                        Dim days As Long = Int(Math.Abs(rest) / 3600 / 24)
+                        rest = Math.Abs(rest) Mod 86400
+                        Dim hours As Long = Int(Math.Abs(rest) / 3600)
+                        rest = Math.Abs(rest) Mod 3600
+                        Dim minutes As Long = Int(Math.Abs(rest) / 60)
+                        rest = Math.Abs(rest) Mod 60
                         ' A unit whose count is zero is left out, so the text can start with a
                         ' space. The Trim on the negative branch removes that space before the "-"
                         ' is added.
-                        .tb2Integ.Text = IIf(n <> 0, n & " " & GetWord("years"), "").ToString() ' display the result in UI
-                        .tb2Integ.Text = .tb2Integ.Text & IIf(o <> 0, " " & o & " " & GetWord("months2"), "").ToString()
-                        .tb2Integ.Text = .tb2Integ.Text & IIf(p <> 0, " " & p & " " & GetWord("weeks"), "").ToString()
-                        .tb2Integ.Text = .tb2Integ.Text & IIf(q <> 0, " " & q & " " & GetWord("days"), "").ToString()
-                        .tb2Integ.Text = .tb2Integ.Text & IIf(h <> 0, " " & h & " " & GetWord("hours"), "").ToString()
-                        .tb2Integ.Text = .tb2Integ.Text & IIf(m <> 0, " " & m & " " & GetWord("mins2"), "").ToString()
-                        .tb2Integ.Text = .tb2Integ.Text & IIf(r2 <> 0, " " & r2 & " " & GetWord("secs"), "").ToString() ' display the result in UI
-                        ' Any non-zero r1 below 1 is negative, that is, To is before From. Because
-                        ' the parts were built from Math.Abs, the sign is added once in front of
-                        ' the whole text.
-                        If r1 = 0 Then
+                        .tb2Integ.Text = IIf(years <> 0, years & " " & GetWord("years"), "").ToString() ' display the result in UI
+                        .tb2Integ.Text = .tb2Integ.Text & IIf(months <> 0, " " & months & " " & GetWord("months2"), "").ToString()
+                        .tb2Integ.Text = .tb2Integ.Text & IIf(weeks <> 0, " " & weeks & " " & GetWord("weeks"), "").ToString()
+                        .tb2Integ.Text = .tb2Integ.Text & IIf(days <> 0, " " & days & " " & GetWord("days"), "").ToString()
+                        .tb2Integ.Text = .tb2Integ.Text & IIf(hours <> 0, " " & hours & " " & GetWord("hours"), "").ToString()
+                        .tb2Integ.Text = .tb2Integ.Text & IIf(minutes <> 0, " " & minutes & " " & GetWord("mins2"), "").ToString()
+                        .tb2Integ.Text = .tb2Integ.Text & IIf(rest <> 0, " " & rest & " " & GetWord("secs"), "").ToString() ' display the result in UI
+                        ' Any non-zero diffSeconds below 1 is negative, that is, To is before
+                        ' From. Because the parts were built from Math.Abs, the sign is added once
+                        ' in front of the whole text.
+                        If diffSeconds = 0 Then
                             .tb2Integ.Text = GetWord("no_diff")
-                        ElseIf r1 < 1 Then
+                        ElseIf diffSeconds < 1 Then
                             .tb2Integ.Text = "-" & .tb2Integ.Text.Trim
                         End If
                     Catch ex As Exception ' if we encounter an out of range error
