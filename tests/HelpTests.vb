@@ -1,6 +1,6 @@
 Module HelpTests
 
-    Public Sub J12_HelpMenuOpensEachPage()
+    Public Sub HelpMenuOpensEachPage()
         Dim pages As New Dictionary(Of ToolStripItem, String) From {
             {MainForm.tsmiHHelp, My.Settings.u_help}, {MainForm.tsmiHVT, My.Settings.u_ytb}, {MainForm.tsmiNew, My.Settings.u_updates},
             {MainForm.tsmiHRecommend, My.Settings.u_recommend}, {MainForm.tsmiSupport, My.Settings.u_support}, {MainForm.tsmiHHome, My.Settings.u_home},
@@ -11,7 +11,7 @@ Module HelpTests
         Next
     End Sub
 
-    Public Sub J12_HelpPageFollowsTheLanguageAlsoOnF1()
+    Public Sub HelpPageFollowsTheLanguageAlsoOnF1()
         Try
             My.Settings.lang = "de"
             Equal(My.Settings.u_help_de, OpenedBy(Sub() ClickMenu(MainForm.tsmiHHelp)), "German help")
@@ -25,7 +25,7 @@ Module HelpTests
         End Try
     End Sub
 
-    Public Sub J12_AboutShowsTheLicenceType()
+    Public Sub AboutShowsTheLicenceType()
         Dim shown As IAsyncResult = Later(Sub() ClickMenu(MainForm.tsmiHAbout))
         Dim about As Form = WaitDialog()
         Ui(Sub()
@@ -36,7 +36,7 @@ Module HelpTests
         MainForm.EndInvoke(shown)
     End Sub
 
-    Public Sub J12_CheckForTheLatestVersion()
+    Public Sub CheckForTheLatestVersion()
         Dim checking As IAsyncResult = Later(Sub() ClickMenu(MainForm.tsmiHLatest))
         Dim box As Form = WaitDialog()
         Equal("You are using the latest version.", Said(box), "same version on the update server")
@@ -58,14 +58,14 @@ Module HelpTests
         End Try
     End Sub
 
-    Public Sub J13_BuyAndF5OpenTheOrderPageAndRetrieveItsPage()
+    Public Sub BuyAndF5OpenTheOrderPageAndRetrieveItsPage()
         Equal(My.Settings.u_order, OpenedBy(Sub() ClickMenu(MainForm.tsmiLBuy)), "buy")
         Check(My.Settings.u_order.EndsWith("source=ui"), "order page tagged from the interface")
         Equal(My.Settings.u_order, OpenedBy(Sub() Raise("Main_KeyUp", MainForm, New KeyEventArgs(Keys.F5))), "F5 in trial")
         Equal(My.Settings.u_key, OpenedBy(Sub() ClickMenu(MainForm.tsmiLRetrieve)), "retrieve key")
     End Sub
 
-    Public Sub J13_EnteredKeyIsRefusedAndAnEmptyEntryEndsQuietly()
+    Public Sub EnteredKeyIsRefusedAndAnEmptyEntryEndsQuietly()
         Dim entering As IAsyncResult = Later(Sub() ClickMenu(MainForm.tsmiLInput))
         Type(WaitDialog(), "ABCD-EFGH-IJKL-MNOP")
         Dim box As Form = WaitDialog()
@@ -78,7 +78,7 @@ Module HelpTests
         Check(MainForm.Text.EndsWith("Trial version - <F5> Buy now"), "still in trial")
     End Sub
 
-    Public Sub J14_TrialLockCountsDownAndOffersKeyAndOrder()
+    Public Sub TrialLockCountsDownAndOffersKeyAndOrder()
         Ui(Sub() Raise("Me_Activated", MainForm, EventArgs.Empty))
         Try
             Dim ticking As IAsyncResult = Later(Sub() Raise("t_Tick", MainForm.t, EventArgs.Empty))

@@ -4,7 +4,7 @@ Module LanguageTests
         Return MainForm.cmsLangs.Items.Cast(Of ToolStripItem).First(Function(item) item.Text = text)
     End Function
 
-    Public Sub J11_LanguageMenuSwitchesTheInterfaceAndIsSaved()
+    Public Sub LanguageMenuSwitchesTheInterfaceAndIsSaved()
         Try
             Ui(Sub() ClickMenu(LanguageItem("Deutsch")))
             Equal("de", My.Settings.lang, "choice saved")
@@ -33,7 +33,7 @@ Module LanguageTests
         Ui(Sub() Equal("Result", MainForm.lR1.Text, "English again"))
     End Sub
 
-    Public Sub J11_EveryLanguageFileHoldsTheKeysOfEnglish()
+    Public Sub EveryLanguageFileHoldsTheKeysOfEnglish()
         Dim keys As Func(Of String, String()) = Function(file)
                                                     Dim doc As New Xml.XmlDocument
                                                     doc.Load(file)

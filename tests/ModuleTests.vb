@@ -1,6 +1,6 @@
 Module ModuleTests
 
-    Public Sub J2_CalendarModeAddsAndSubtractsDuration()
+    Public Sub CalendarModeAddsAndSubtractsDuration()
         Ui(Sub()
                MainForm.rb1Calendar.Checked = True
                MainForm.dtp1Date.Value = New Date(2024, 1, 1)
@@ -21,7 +21,7 @@ Module ModuleTests
            End Sub)
     End Sub
 
-    Public Sub J2_ResultPastTheCalendarSaysOutOfRange()
+    Public Sub ResultPastTheCalendarSaysOutOfRange()
         Ui(Sub()
                MainForm.dtp1Date.Value = New Date(9998, 12, 1)
                SetQuiet("nud1Y", 5)
@@ -40,7 +40,7 @@ Module ModuleTests
         End Try
     End Sub
 
-    Public Sub J3_WorkingAndWeekendDaysStepOverTheWeekendSetting()
+    Public Sub WorkingAndWeekendDaysStepOverTheWeekendSetting()
         Ui(Sub()
                MainForm.rb1Weekdays.Checked = True
                MainForm.dtp1Date.Value = New Date(2024, 1, 5) ' a Friday
@@ -60,7 +60,7 @@ Module ModuleTests
            End Sub)
     End Sub
 
-    Public Sub J4_DifferenceTotalsAndIntegratedText()
+    Public Sub DifferenceTotalsAndIntegratedText()
         Ui(Sub()
                MainForm.dtp2DateFrom.Value = New Date(2024, 1, 1) : MainForm.dtp2TimeFrom.Value = New Date(2024, 1, 1, 0, 0, 0)
                MainForm.dtp2DateTo.Value = New Date(2024, 1, 2) : MainForm.dtp2TimeTo.Value = New Date(2024, 1, 2, 1, 1, 1)
@@ -75,7 +75,7 @@ Module ModuleTests
            End Sub)
     End Sub
 
-    Public Sub J5_DayCountsIncludeBothEndsEitherWay()
+    Public Sub DayCountsIncludeBothEndsEitherWay()
         Ui(Sub()
                MainForm.dtp3From.Value = New Date(2024, 1, 1, 10, 0, 0) ' Monday
                MainForm.dtp3To.Value = New Date(2024, 1, 14, 9, 0, 0) ' Sunday
@@ -90,7 +90,7 @@ Module ModuleTests
            End Sub)
     End Sub
 
-    Public Sub J6_ConverterConvertsEachUnitToAllOthers()
+    Public Sub ConverterConvertsEachUnitToAllOthers()
         Ui(Sub()
                SetQuiet("nud4D", 1)
                DTCalculate("CONV", False)
@@ -107,7 +107,7 @@ Module ModuleTests
            End Sub)
     End Sub
 
-    Public Sub J7_UnixDaysSecondsAndDateStayInStep()
+    Public Sub UnixDaysSecondsAndDateStayInStep()
         Ui(Sub()
                MainForm.rb5.PerformClick()
                Check(MainForm.p5.Visible, "module 5 shown")

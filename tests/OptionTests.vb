@@ -1,6 +1,6 @@
 Module OptionTests
 
-    Public Sub J8_TimeZonesConvertListSortAndSave()
+    Public Sub TimeZonesConvertListSortAndSave()
         Ui(Sub()
                MainForm.rb6.PerformClick()
                Check(MainForm.p6.Visible, "module 6 shown")
@@ -17,7 +17,7 @@ Module OptionTests
            End Sub)
     End Sub
 
-    Public Sub J8_ColumnClickFlipsOrderAndMovesArrow()
+    Public Sub ColumnClickFlipsOrderAndMovesArrow()
         Ui(Sub()
                Dim items As ListView.ListViewItemCollection = MainForm.tlv6All.Items
                Raise("tlv_ColumnClick", MainForm.tlv6All, New ColumnClickEventArgs(0))
@@ -34,7 +34,7 @@ Module OptionTests
            End Sub)
     End Sub
 
-    Public Sub J9_WeekendDaysSavedUsedAndReset()
+    Public Sub WeekendDaysSavedUsedAndReset()
         Ui(Sub()
                Raise("Me_Activated", MainForm, EventArgs.Empty)
                Try
@@ -61,7 +61,7 @@ Module OptionTests
            End Sub)
     End Sub
 
-    Public Sub J10_CopyButtonsPutTheirResultOnTheClipboard()
+    Public Sub CopyButtonsPutTheirResultOnTheClipboard()
         Ui(Sub()
                Dim pairs As New Dictionary(Of String, Func(Of String)) From {
                    {"rb1:b1Copy", Function() MainForm.tb1Result.Text},

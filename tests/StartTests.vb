@@ -1,7 +1,7 @@
 Module StartTests
 
-    ' J1 as a user starts it: the built program in its own process with a fresh home.
-    Public Sub J1_FirstStartWritesLanguageAndWeekends()
+    ' As a user starts it: the built program in its own process with a fresh home.
+    Public Sub FirstStartWritesLanguageAndWeekends()
         Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(home)
         Dim info As New ProcessStartInfo("mono", "App.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
@@ -20,8 +20,8 @@ Module StartTests
         End Try
     End Sub
 
-    ' J1 in this process: module 1 shown with the language file's texts, then the trial title.
-    Public Sub J1_MainOpensOnModule1WithLanguageTextsAndTrialTitle()
+    ' In this process: module 1 shown with the language file's texts, then the trial title.
+    Public Sub MainOpensOnModule1WithLanguageTextsAndTrialTitle()
         Check(MainForm IsNot Nothing, "main form started")
         Ui(Sub()
                Check(MainForm.p1.Visible AndAlso Not MainForm.p2.Visible, "module 1 shown")
