@@ -308,6 +308,8 @@ Module SelfService
                         For Each TimeZone As TimeZoneInfo In TimeZoneInfo.GetSystemTimeZones
                             .tlv6All.Items.Add(TimeZone.DisplayName).SubItems.Add(Format(TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DT, tz, TimeZone.Id), "Long Date") & " " & Format(TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DT, tz, TimeZone.Id), "Long Time"))
                         Next
+                        ' each row was sorted in before its time was added:
+                        .tlv6All.Sort()
                     End If
             End Select
         End With

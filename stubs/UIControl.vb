@@ -18,8 +18,15 @@ Namespace TSSFL.UIControl
         End Sub
 
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements Collections.IComparer.Compare
-            Dim result As Integer = String.Compare(CType(x, ListViewItem).SubItems(column).Text, CType(y, ListViewItem).SubItems(column).Text)
+            Dim result As Integer = String.Compare(ColumnText(x), ColumnText(y))
             Return IIf(order = SortOrder.Descending, -result, result)
+        End Function
+
+        ' A row added to a sorted list is sorted before its later columns are added: it counts as empty text there.
+        Private Function ColumnText(ByVal row As Object) As String
+            Dim item As ListViewItem = CType(row, ListViewItem)
+            If column < item.SubItems.Count Then Return item.SubItems(column).Text
+            Return ""
         End Function
     End Class
 
