@@ -1,5 +1,5 @@
 ' Stand-in for the maker's TSSFL.UIControl library (not served by any registry): the list view
-' the main form places and the comparer that sorts it by one column.
+' the main form places and the comparer that sorts it by one column, by date where both texts are dates.
 Namespace TSSFL.UIControl
 
     Public Class TListView
@@ -18,7 +18,11 @@ Namespace TSSFL.UIControl
         End Sub
 
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements Collections.IComparer.Compare
-            Dim result As Integer = String.Compare(ColumnText(x), ColumnText(y))
+            ' Texts that both read as dates (in the culture Format wrote them in) compare as dates.
+            Dim textX As String = ColumnText(x), textY As String = ColumnText(y)
+            Dim dateX, dateY As Date
+            Dim result As Integer = String.Compare(textX, textY)
+            If Date.TryParse(textX, dateX) AndAlso Date.TryParse(textY, dateY) Then result = Date.Compare(dateX, dateY)
             Return IIf(order = SortOrder.Descending, -result, result)
         End Function
 

@@ -26,12 +26,14 @@ Module OptionTests
                Raise("tlv_ColumnClick", MainForm.tlv6All, New ColumnClickEventArgs(1))
                Equal("Time zone", MainForm.tlv6All.Columns(0).Text, "arrow left zone column")
                Equal("Date & Time ▲", MainForm.tlv6All.Columns(1).Text, "ascending arrow on time column")
-               Check(String.Compare(items(0).SubItems(1).Text, items(items.Count - 1).SubItems(1).Text) <= 0, "ascending by time")
-               MainForm.dtp6Time.Value = MainForm.dtp6Time.Value.AddHours(1)
+               Check(Date.Parse(items(0).SubItems(1).Text) <= Date.Parse(items(items.Count - 1).SubItems(1).Text), "ascending by time")
+               ' Thursday 01:00 in any base zone: the list spans Wednesday and Thursday, whose names sort the other way.
+               MainForm.dtp6Date.Value = New Date(2026, 12, 17)
+               MainForm.dtp6Time.Value = New Date(2026, 12, 17, 1, 0, 0)
                Equal(TimeZoneInfo.GetSystemTimeZones.Count, items.Count, "refresh while sorted by time keeps every zone")
                For i As Integer = 1 To items.Count - 1
                    Check(items(i).SubItems.Count > 1 AndAlso items(i).SubItems(1).Text <> "", "row " & i & " has its time")
-                   Check(String.Compare(items(i - 1).SubItems(1).Text, items(i).SubItems(1).Text) <= 0, "row " & i & " in order after refresh")
+                   Check(Date.Parse(items(i - 1).SubItems(1).Text) <= Date.Parse(items(i).SubItems(1).Text), "row " & i & " in order of time after refresh")
                Next
                Raise("tlv_ColumnClick", MainForm.tlv6All, New ColumnClickEventArgs(0))
                Raise("tlv_ColumnClick", MainForm.tlv6All, New ColumnClickEventArgs(0))
