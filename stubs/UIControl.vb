@@ -21,8 +21,12 @@ Namespace TSSFL.UIControl
             ' Texts that both read as dates (in the culture Format wrote them in) compare as dates.
             Dim textX As String = ColumnText(x), textY As String = ColumnText(y)
             Dim dateX, dateY As Date
-            Dim result As Integer = String.Compare(textX, textY)
-            If Date.TryParse(textX, dateX) AndAlso Date.TryParse(textY, dateY) Then result = Date.Compare(dateX, dateY)
+            Dim result As Integer
+            If Date.TryParse(textX, dateX) AndAlso Date.TryParse(textY, dateY) Then
+                result = Date.Compare(dateX, dateY)
+            Else
+                result = String.Compare(textX, textY)
+            End If
             Return IIf(order = SortOrder.Descending, -result, result)
         End Function
 
